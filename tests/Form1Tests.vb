@@ -101,4 +101,42 @@ Public Class Form1Tests
             Assert.Equal(Global.RuntimeDirs.My.Resources.colors.GetPixel(0, 0), shown())
         End Using
     End Sub
+
+    'Starts stubs/render.sh under the given name from a shell that exits at once, since Mono names a
+    'child of its own by its whole path, and waits for the name before Mono first looks at the process.
+    Private Shared Function StartStandIn(name As String) As Process
+        Dim script As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "render.sh")
+        Dim shell As New ProcessStartInfo("bash", "-c ""'" & script & "' " & name & " >/dev/null & echo $!""") With {
+            .UseShellExecute = False, .RedirectStandardOutput = True}
+        Dim id As String = Process.Start(shell).StandardOutput.ReadLine()
+        For i As Integer = 1 To 100
+            If File.ReadAllText("/proc/" & id & "/comm").Trim() = name Then Exit For
+            Threading.Thread.Sleep(50)
+        Next
+        Return Process.GetProcessById(CInt(id))
+    End Function
+
+    Private Shared Function Nice(process As Process) As Integer
+        Return CInt(File.ReadAllText("/proc/" & process.Id & "/stat").Split(" "c)(18))
+    End Function
+
+    <Fact>
+    Public Sub PriorityButtons_SetTheRenderProcessNice()
+        Dim render As Process = StartStandIn("Render")
+        Dim other As Process = StartStandIn("Other")
+        Try
+            Using form As Form1 = ShowIn()
+                form.RadioButton1.Checked = True
+                Assert.Equal(-5, Nice(render))
+                form.RadioButton3.Checked = True
+                Assert.Equal(10, Nice(render))
+                form.RadioButton2.Checked = True
+                Assert.Equal(0, Nice(render))
+                Assert.Equal(0, Nice(other))
+            End Using
+        Finally
+            render.Kill()
+            other.Kill()
+        End Try
+    End Sub
 End Class
