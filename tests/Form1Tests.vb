@@ -130,9 +130,9 @@ Public Class Form1Tests
                 Assert.Equal(-5, Nice(render))
                 form.RadioButton3.Checked = True
                 Assert.Equal(10, Nice(render))
+                Assert.Equal(0, Nice(other))
                 form.RadioButton2.Checked = True
                 Assert.Equal(0, Nice(render))
-                Assert.Equal(0, Nice(other))
             End Using
         Finally
             render.Kill()
