@@ -19,6 +19,8 @@ Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArg
         End Try
     End Sub
 Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        ' With nothing selected the joined path would start at the drive's root, so nothing is done.
+        If ComboBox1.SelectedItem Is Nothing Then Exit Sub
         ' The open is tried first, and any exception from it, not only a missing folder, sends
         ' control to the Catch. Example: with "C:\Work\Fig" selected, this opens
         ' "C:\Work\Fig\runtime".
@@ -35,6 +37,7 @@ Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.Event
         End Try
     End Sub
 Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+        If ComboBox1.SelectedItem Is Nothing Then Exit Sub
         Try 'Try to open folder...
             Process.Start(ComboBox1.SelectedItem + "\runtime\Geometries", Me.Focus) 'then open it
         Catch ex As Exception
@@ -43,6 +46,7 @@ Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.Event
         End Try
     End Sub
 Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
+        If ComboBox1.SelectedItem Is Nothing Then Exit Sub
         Try 'try to open
             Process.Start(ComboBox1.SelectedItem + "\runtime\Textures", Me.Focus)
         Catch ex As Exception
@@ -51,6 +55,7 @@ Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.Event
         End Try
     End Sub
 Private Sub Button16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button16.Click
+        If ComboBox1.SelectedItem Is Nothing Then Exit Sub
         Try 'try to open
             Process.Start(ComboBox1.SelectedItem + "\runtime\Python", Me.Focus)
         Catch ex As Exception
@@ -59,6 +64,7 @@ Private Sub Button16_Click(ByVal sender As System.Object, ByVal e As System.Even
         End Try
     End Sub
 Private Sub Button17_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button17.Click
+        If ComboBox1.SelectedItem Is Nothing Then Exit Sub
         Try 'try to open
             ' The apostrophe is part of the folder name and is passed through as it stands.
             Process.Start(ComboBox1.SelectedItem + "\runtime\Readme's", Me.Focus)
@@ -68,6 +74,7 @@ Private Sub Button17_Click(ByVal sender As System.Object, ByVal e As System.Even
         End Try
     End Sub
 Private Sub Button18_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button18.Click
+        If ComboBox1.SelectedItem Is Nothing Then Exit Sub
         Try 'try to open
             Process.Start(ComboBox1.SelectedItem + "\runtime\Weblinks", Me.Focus)
         Catch ex As Exception
@@ -76,6 +83,7 @@ Private Sub Button18_Click(ByVal sender As System.Object, ByVal e As System.Even
         End Try
     End Sub
 Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
+        If ComboBox1.SelectedItem Is Nothing Then Exit Sub
         Try 'try to open
             ' Libraries is also the parent of the folders opened by Button5 to Button15.
             Process.Start(ComboBox1.SelectedItem + "\runtime\Libraries", Me.Focus)
@@ -85,6 +93,7 @@ Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.Event
         End Try
     End Sub
 Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
+        If ComboBox1.SelectedItem Is Nothing Then Exit Sub
         Try 'try to open
             ' CreateDirectory builds the whole chain, so this button also makes runtime and
             ' runtime\Libraries when they are absent. Example: "C:\Work\Fig" gives
@@ -96,6 +105,7 @@ Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.Event
         End Try
     End Sub
 Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
+        If ComboBox1.SelectedItem Is Nothing Then Exit Sub
         Try 'try to open
             Process.Start(ComboBox1.SelectedItem + "\runtime\Libraries\Character", Me.Focus)
         Catch ex As Exception
@@ -104,6 +114,7 @@ Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.Event
         End Try
     End Sub
 Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
+        If ComboBox1.SelectedItem Is Nothing Then Exit Sub
         Try 'try to open
             Process.Start(ComboBox1.SelectedItem + "\runtime\Libraries\Collections", Me.Focus)
         Catch ex As Exception
@@ -112,6 +123,7 @@ Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.Event
         End Try
     End Sub
 Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button8.Click
+        If ComboBox1.SelectedItem Is Nothing Then Exit Sub
         Try 'try to open
             Process.Start(ComboBox1.SelectedItem + "\runtime\Libraries\Face", Me.Focus)
         Catch ex As Exception
@@ -120,6 +132,7 @@ Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.Event
         End Try
     End Sub
 Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button9.Click
+        If ComboBox1.SelectedItem Is Nothing Then Exit Sub
         Try 'try to open
             Process.Start(ComboBox1.SelectedItem + "\runtime\Libraries\Hair", Me.Focus)
         Catch ex As Exception
@@ -128,6 +141,7 @@ Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.Event
         End Try
     End Sub
 Private Sub Button10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button10.Click
+        If ComboBox1.SelectedItem Is Nothing Then Exit Sub
         Try 'try to open
             Process.Start(ComboBox1.SelectedItem + "\runtime\Libraries\Hand", Me.Focus)
         Catch ex As Exception
@@ -136,6 +150,7 @@ Private Sub Button10_Click(ByVal sender As System.Object, ByVal e As System.Even
         End Try
     End Sub
 Private Sub Button11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button11.Click
+        If ComboBox1.SelectedItem Is Nothing Then Exit Sub
         Try 'try to open
             Process.Start(ComboBox1.SelectedItem + "\runtime\Libraries\Light", Me.Focus)
         Catch ex As Exception
@@ -144,6 +159,7 @@ Private Sub Button11_Click(ByVal sender As System.Object, ByVal e As System.Even
         End Try
     End Sub
 Private Sub Button12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button12.Click
+        If ComboBox1.SelectedItem Is Nothing Then Exit Sub
         Try 'try to open
             Process.Start(ComboBox1.SelectedItem + "\runtime\Libraries\Materials", Me.Focus)
         Catch ex As Exception
@@ -152,6 +168,7 @@ Private Sub Button12_Click(ByVal sender As System.Object, ByVal e As System.Even
         End Try
     End Sub
 Private Sub Button13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button13.Click
+        If ComboBox1.SelectedItem Is Nothing Then Exit Sub
         Try 'try to open
             Process.Start(ComboBox1.SelectedItem + "\runtime\Libraries\Pose", Me.Focus)
         Catch ex As Exception
@@ -160,6 +177,7 @@ Private Sub Button13_Click(ByVal sender As System.Object, ByVal e As System.Even
         End Try
     End Sub
 Private Sub Button14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button14.Click
+        If ComboBox1.SelectedItem Is Nothing Then Exit Sub
         Try 'try to open
             Process.Start(ComboBox1.SelectedItem + "\runtime\Libraries\Props", Me.Focus)
         Catch ex As Exception
@@ -168,6 +186,7 @@ Private Sub Button14_Click(ByVal sender As System.Object, ByVal e As System.Even
         End Try
     End Sub
 Private Sub Button15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button15.Click
+        If ComboBox1.SelectedItem Is Nothing Then Exit Sub
         Try 'try to open
             Process.Start(ComboBox1.SelectedItem + "\runtime\Libraries\Scene", Me.Focus)
         Catch ex As Exception
@@ -212,8 +231,8 @@ Private Sub RadioButton2_CheckedChanged(ByVal sender As System.Object, ByVal e A
         Try
             p = System.Diagnostics.Process.GetProcesses()
             For Each proc As Process In p
-                ' ProcessName holds the name without a path, and the test is a whole-string match,
-                ' so each name to handle needs its own block.
+                ' ProcessName holds the name without a path or extension, and each test but the last
+                ' is a whole-string match, so each name to handle needs its own block.
                 If proc.ProcessName = "Poser executable file" Then
                     proc.PriorityClass = ProcessPriorityClass.Normal
                 End If
@@ -232,7 +251,7 @@ Private Sub RadioButton2_CheckedChanged(ByVal sender As System.Object, ByVal e A
         Try
             p = System.Diagnostics.Process.GetProcesses()
             For Each proc As Process In p
-                If proc.ProcessName = "FFRender.exe" Then
+                If proc.ProcessName = "FFRender" Then
                     proc.PriorityClass = ProcessPriorityClass.Normal
                 End If
             Next
@@ -241,7 +260,7 @@ Private Sub RadioButton2_CheckedChanged(ByVal sender As System.Object, ByVal e A
         Try
             p = System.Diagnostics.Process.GetProcesses()
             For Each proc As Process In p
-                If proc.ProcessName = "FFRenderer.exe" Then
+                If proc.ProcessName = "FFRenderer" Then
                     proc.PriorityClass = ProcessPriorityClass.Normal
                 End If
             Next
@@ -277,7 +296,7 @@ Private Sub RadioButton2_CheckedChanged(ByVal sender As System.Object, ByVal e A
         Try
             p = System.Diagnostics.Process.GetProcesses()
             For Each proc As Process In p
-                If proc.ProcessName = "*poser*" Then
+                If proc.ProcessName Like "*poser*" Then
                     proc.PriorityClass = ProcessPriorityClass.Normal
                 End If
             Next
@@ -313,7 +332,7 @@ Private Sub RadioButton1_CheckedChanged(ByVal sender As System.Object, ByVal e A
         Try
             p = System.Diagnostics.Process.GetProcesses()
             For Each proc As Process In p
-                If proc.ProcessName = "FFRender.exe" Then
+                If proc.ProcessName = "FFRender" Then
                     proc.PriorityClass = ProcessPriorityClass.AboveNormal
                 End If
             Next
@@ -322,7 +341,7 @@ Private Sub RadioButton1_CheckedChanged(ByVal sender As System.Object, ByVal e A
         Try
             p = System.Diagnostics.Process.GetProcesses()
             For Each proc As Process In p
-                If proc.ProcessName = "FFRenderer.exe" Then
+                If proc.ProcessName = "FFRenderer" Then
                     proc.PriorityClass = ProcessPriorityClass.AboveNormal
                 End If
             Next
@@ -358,7 +377,7 @@ Private Sub RadioButton1_CheckedChanged(ByVal sender As System.Object, ByVal e A
         Try
             p = System.Diagnostics.Process.GetProcesses()
             For Each proc As Process In p
-                If proc.ProcessName = "*poser*" Then
+                If proc.ProcessName Like "*poser*" Then
                     proc.PriorityClass = ProcessPriorityClass.AboveNormal
                 End If
             Next
@@ -392,7 +411,7 @@ Private Sub RadioButton3_CheckedChanged(ByVal sender As System.Object, ByVal e A
         Try
             p = System.Diagnostics.Process.GetProcesses()
             For Each proc As Process In p
-                If proc.ProcessName = "FFRender.exe" Then
+                If proc.ProcessName = "FFRender" Then
                     proc.PriorityClass = ProcessPriorityClass.BelowNormal
                 End If
             Next
@@ -401,7 +420,7 @@ Private Sub RadioButton3_CheckedChanged(ByVal sender As System.Object, ByVal e A
         Try
             p = System.Diagnostics.Process.GetProcesses()
             For Each proc As Process In p
-                If proc.ProcessName = "FFRenderer.exe" Then
+                If proc.ProcessName = "FFRenderer" Then
                     proc.PriorityClass = ProcessPriorityClass.BelowNormal
                 End If
             Next
@@ -437,7 +456,7 @@ Private Sub RadioButton3_CheckedChanged(ByVal sender As System.Object, ByVal e A
         Try
             p = System.Diagnostics.Process.GetProcesses()
             For Each proc As Process In p
-                If proc.ProcessName = "*poser*" Then
+                If proc.ProcessName Like "*poser*" Then
                     proc.PriorityClass = ProcessPriorityClass.BelowNormal
                 End If
             Next

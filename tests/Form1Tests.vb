@@ -46,12 +46,18 @@ Public Class Form1Tests
     <InlineData("Button15", "runtime/Libraries/Scene")>
     Public Sub FolderButton_LeavesItsFolderOnDisk(button As String, folder As String)
         Using form As Form1 = ShowIn("item")
+            Dim click As Action =
+                Sub()
+                    Try
+                        DirectCast(form.Controls(button), Button).PerformClick()
+                    Catch ex As Win32Exception
+                        'Mono 6.8 cannot open a folder, so the retry after the create throws.
+                    End Try
+                End Sub
+            click()
+            Assert.False(Directory.Exists(Path.Combine(Path.GetPathRoot(Environment.CurrentDirectory), folder)))
             form.ComboBox1.SelectedIndex = 0
-            Try
-                DirectCast(form.Controls(button), Button).PerformClick()
-            Catch ex As Win32Exception
-                'Mono 6.8 cannot open a folder, so the retry after the create throws.
-            End Try
+            click()
             Assert.True(Directory.Exists(Path.Combine(form.ComboBox1.SelectedItem, folder)))
         End Using
     End Sub
@@ -124,17 +130,22 @@ Public Class Form1Tests
     Public Sub PriorityButtons_SetTheRenderProcessNice()
         Dim render As Process = StartStandIn("Render")
         Dim other As Process = StartStandIn("Other")
+        Dim ffRender As Process = StartStandIn("FFRender")
         Try
             Using form As Form1 = ShowIn()
                 form.RadioButton1.Checked = True
                 Assert.Equal(-5, Nice(render))
+                Assert.Equal(-5, Nice(ffRender))
                 form.RadioButton3.Checked = True
                 Assert.Equal(10, Nice(render))
+                Assert.Equal(10, Nice(ffRender))
                 Assert.Equal(0, Nice(other))
                 form.RadioButton2.Checked = True
                 Assert.Equal(0, Nice(render))
+                Assert.Equal(0, Nice(ffRender))
             End Using
         Finally
+            ffRender.Kill()
             render.Kill()
             other.Kill()
         End Try
